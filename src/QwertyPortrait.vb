@@ -1,0 +1,3 @@
+Public Class QwertyPortrait
+
+End Class
