@@ -22,8 +22,8 @@ Public Class AlphaKeypad
     Dim clickedbtn As Button
 
     Private Sub text1pos()
-        ' Any position past the end puts the caret at the end, for texts of up to 99 characters.
-        TextBox1.SelectionStart = 99
+        ' Puts the caret at the end of the text.
+        TextBox1.SelectionStart = TextBox1.Text.Length
         TextBox1.Focus()
     End Sub
 
@@ -134,8 +134,7 @@ Public Class AlphaKeypad
     Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         Me.Hide()
 
-        ' Any other storloc value only hides the keypad. Enter does not clear the text, so it is
-        ' still there on the next opening.
+        ' Any other storloc value only hides the keypad.
         Select Case Form1.storloc
             Case 1
                 Form1.Timer1.Enabled = False
@@ -156,6 +155,7 @@ Public Class AlphaKeypad
             Case 4
                 Form1.TextBox11.Text = TextBox1.Text
         End Select
+        TextBox1.Text = ""
 
     End Sub
 
@@ -165,21 +165,11 @@ Public Class AlphaKeypad
     End Sub
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
-        ' A trailing "}" is taken as the end of a "{Fn}" entry.
-        If Mid(TextBox1.Text, TextBox1.Text.Length, 1) = "}" Then
-            ' 4 or 5 characters is exactly one "{F1}" or "{F10}".
-            If TextBox1.Text.Length = 4 Or TextBox1.Text.Length = 5 Then
-                TextBox1.Text = ""
-                text1pos()
-                Exit Sub
-            Else
-                ' Removes "F1}" plus "{", or "10}" plus "F", leaving the "{" that the next line
-                ' strips.
-                TextBox1.Text = Mid(TextBox1.Text, 1, TextBox1.Text.Length - 4)
-                If Mid(TextBox1.Text, TextBox1.Text.Length, 1) = "{" Then
-                    TextBox1.Text = Mid(TextBox1.Text, 1, TextBox1.Text.Length - 1)
-                End If
-            End If
+        ' A trailing "{F1}" to "{F9}", or "{F10}" to "{F12}", is removed whole.
+        If TextBox1.Text Like "*{F#}" Then
+            TextBox1.Text = Mid(TextBox1.Text, 1, TextBox1.Text.Length - 4)
+        ElseIf TextBox1.Text Like "*{F1#}" Then
+            TextBox1.Text = Mid(TextBox1.Text, 1, TextBox1.Text.Length - 5)
         ElseIf TextBox1.Text.Length <> 0 Then
             TextBox1.Text = Mid(TextBox1.Text, 1, TextBox1.Text.Length - 1)
         End If
