@@ -82,7 +82,7 @@ Public Class AlphaKeypad
     ''' <summary>
     ''' Shift and Extra index this array, so it must be filled before either is pressed.
     ''' </summary>
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AlphaKeypad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         buttons(1) = Button1
         buttons(2) = Button2
         buttons(3) = Button3
